@@ -29,7 +29,7 @@ Public Class protecaoTela
         RefreshClock()
     End Sub
 
-    Private Sub protecaoTela_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub protecaoTela_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown, currentTime.MouseDown
         Me.Close()
     End Sub
 

@@ -2,8 +2,8 @@ Imports System.Reflection
 
 Public Class ScreenSaverTests
 
-    Private Shared Sub Raise(ByVal form As Form, ByVal handler As String, ByVal args As EventArgs)
-        GetType(Control).GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(form, {args})
+    Private Shared Sub Raise(ByVal target As Control, ByVal handler As String, ByVal args As EventArgs)
+        GetType(Control).GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {args})
     End Sub
 
     <Fact>
@@ -22,10 +22,10 @@ Public Class ScreenSaverTests
     End Sub
 
     <Fact>
-    Public Sub AClickClosesItToo()
+    Public Sub AClickOnTheClockClosesItToo()
         Dim saver As New Global.protecaoTela.protecaoTela
         saver.Show()
-        Raise(saver, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
+        Raise(saver.currentTime, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
         Assert.True(saver.IsDisposed)
     End Sub
 
