@@ -18,9 +18,9 @@ Module Geral
             args = "/C"
         End If
 
-        If args.Substring(0, 2) = "/C" Then
+        If Left(args, 2) = "/C" Then
             config.ShowDialog()
-        ElseIf args.Substring(0, 2) = "/S" Then
+        ElseIf Left(args, 2) = "/S" Then
             protecaoTela.ShowDialog()
         Else
             Exit Sub

@@ -6,6 +6,7 @@ Public Class GeralTests
     <InlineData("", "^Configurar")>
     <InlineData("/c:1234", "^Configurar")>
     <InlineData("/P 1234", Nothing)>
+    <InlineData("x", Nothing)>
     Public Sub MainOpensTheWindowItsArgumentNames(ByVal arg As String, ByVal title As String)
         ' Sends the X server what earlier tests' forms left unsent, so that only the program's window can match.
         Application.DoEvents()
@@ -13,6 +14,7 @@ Public Class GeralTests
         Using program As Process = Process.Start(New ProcessStartInfo("mono", """" & exe & """ " & arg) With {.UseShellExecute = False})
             If title Is Nothing Then
                 Assert.True(program.WaitForExit(20000), "the program should end at once")
+                Assert.Equal(0, program.ExitCode)
                 Return
             End If
             Using search As Process = Process.Start(New ProcessStartInfo("timeout", "20 xdotool search --sync --onlyvisible --name " & title) With {.UseShellExecute = False})
