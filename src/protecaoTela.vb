@@ -34,7 +34,7 @@ Public Class protecaoTela
     End Sub
 
     Private Sub protecaoTela_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
-        ' Keeps the label vertically centred, so a 768-high form and 120-high label give Y = 324.
+        ' Keeps the label vertically centred and as wide as the form.
         currentTime.Location = New Point(0, CInt((Me.Height - currentTime.Height) / 2))
         currentTime.Size = New Size(Me.Width, currentTime.Height)
     End Sub
